@@ -1,0 +1,54 @@
+Partial Class fIR56B
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigator1 As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BtnCreNew As System.Windows.Forms.Button
+    Friend WithEvents BtnSearch As System.Windows.Forms.Button
+    Friend WithEvents BtnUpdate As System.Windows.Forms.Button
+    Friend WithEvents BtnDelete As System.Windows.Forms.Button
+    Friend WithEvents BTNPrint As System.Windows.Forms.Button
+    Friend WithEvents BtnSaveFloppy As System.Windows.Forms.Button
+    Friend WithEvents BtnPrtAll As System.Windows.Forms.Button
+    Friend WithEvents BtnQuit As System.Windows.Forms.Button
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents RBtnSStatus As System.Windows.Forms.RadioButton
+    Friend WithEvents RBtnRStatus As System.Windows.Forms.RadioButton
+    Friend WithEvents RBtnOStatus As System.Windows.Forms.RadioButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Ir56bDS As IR56B.ir56bDS
+    Friend WithEvents EmployeeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents EmployeeTableAdapter As IR56B.ir56bDSTableAdapters.EmployeeTableAdapter
+    Friend WithEvents SurnameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents HKIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ChineseNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FirstNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PassportTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ChkDigitTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MStatusTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SexTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SpouseNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SpousePassportTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SpouseChkDigitTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SpouseHKIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RAreaCodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RAddress1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PEmployerTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CapacityTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CAddressTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RAddress2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SheetNoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EDay1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EDay2TextBox As System.Windows.Forms.TextBox
+End Class
