@@ -2,7 +2,7 @@ Imports System.Security.Principal
 Imports System.Security.AccessControl
 Imports System.Data.OleDb
 Imports System.Text
-Module DBValidat
+Partial Module DBValidat
     Public Const NoRecordMessage As String = "沒有記錄存在。請輸入新記錄。"
     Public Const DeletedRec As String = "刪除一位僱員的記錄！"
     Public Const QuitProgram As String = "是否要離開本程式？"

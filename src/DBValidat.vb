@@ -5,24 +5,12 @@ Imports System.Xml
 ''' Shared state and message helpers used by DBAccess. ProgramVersion is written into new databases;
 ''' CheckDBVersion sets both it and CheckedLargeFont.
 ''' </summary>
-Module DBValidat
+Partial Module DBValidat
 
-    Public ProgramVersion As String
-    ''' <summary>
-    ''' True only when the open database carries version "4.2C" or "4.2E".
-    ''' </summary>
-    Public CheckedLargeFont As Boolean
     Public CrCnt As Integer = 0 'count variable used to calculate the number of records
     Public cntIncome As Double = 0.0 'count variable for summation of income
 
     Public strNullName As String = ""
-
-    ''' <summary>
-    ''' Every caller gets the same exclamation icon and "Error" title.
-    ''' </summary>
-    Public Sub Errbox(ByVal ErrMsg As String)
-        MsgBox(ErrMsg, vbExclamation Or vbOKOnly, "Error")
-    End Sub
 
     Public Sub Msginfo(ByVal inMsg As String)
         MsgBox(inMsg, vbInformation Or vbYes Or vbNo, "DORLENEX InfoBox")
