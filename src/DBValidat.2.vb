@@ -743,6 +743,8 @@ DoneChk:
     ''' </summary>
     Public Function Check_File_Access(ByRef strDirFile As String, _
                                 ByRef FSR As FileSystemRights) As Boolean
+        ' Windows access rules can only be read on Windows; elsewhere the file system itself decides.
+        If Environment.OSVersion.Platform <> PlatformID.Win32NT Then Return True
 
         Try
             Dim myIdentity As WindowsIdentity = WindowsIdentity.GetCurrent
@@ -792,6 +794,8 @@ ChkGroup:
     ''' </summary>
     Public Function Check_Folder_Access(ByRef strDirFile As String, _
                                 ByRef FSR As FileSystemRights) As Boolean
+        ' Windows access rules can only be read on Windows; elsewhere the file system itself decides.
+        If Environment.OSVersion.Platform <> PlatformID.Win32NT Then Return True
 
         Try
             Dim myIdentity As WindowsIdentity = WindowsIdentity.GetCurrent

@@ -70,7 +70,7 @@ Public Class fSaveDir
         ' 8-character strBRN and a 4-character extension. For "C:\12345678.MDB" (15 characters) it
         ' keeps "\12345678.MDB". A path of 12 characters or fewer gives a start below 1, and the
         ' resulting error goes to L1.
-        If Mid(strFilePath, (strFilePath.Length - 12)) <> "\" + My.Settings.strBRN + MDBExt Then
+        If UCase(Mid(strFilePath, (strFilePath.Length - 12))) <> UCase("\" + My.Settings.strBRN + MDBExt) Then
             Me.Enabled = False
             DBValidat.Errbox(WarnFileNMsg1 + My.Settings.strBRN + MDBExt + WarnFileNMsg2)     'Warning
             GoTo L1ErrHandler
@@ -271,7 +271,7 @@ L0:
 
         ' The checks run in this order: name, write access, overwrite, size, then copy. Every
         ' failure jumps to L0, which restores the form and cursor.
-        If Not CheckFileName(txtDBpathDBname.Text.ToUpper.Trim) Then GoTo L0
+        If Not CheckFileName(txtDBpathDBname.Text.Trim) Then GoTo L0
 
         'Check Access Write Permission
         If DBValidat.Check_Folder_Access(SelDir, FileSystemRights.WriteData) = False Then
@@ -279,7 +279,7 @@ L0:
             GoTo L0
         End If
 
-        If My.Computer.FileSystem.FileExists(txtDBpathDBname.Text.ToUpper.Trim) Then
+        If My.Computer.FileSystem.FileExists(txtDBpathDBname.Text.Trim) Then
             If (System.Windows.Forms.MessageBox.Show(FileExistMsg, Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes) Then
                 ' The existing file is removed only after the user answers Yes.
                 My.Computer.FileSystem.DeleteFile(txtDBpathDBname.Text)
