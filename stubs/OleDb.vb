@@ -280,7 +280,7 @@ Namespace Global.System.Data.OleDb
 
         Public Overrides Function ExecuteNonQuery() As Integer
             Dim m As Match = Regex.Match(mText, "^\s*ALTER\s+DATABASE\s+PASSWORD\s+(\S+)\s+(\S+)\s*$", RegexOptions.IgnoreCase)
-            If m.Success And mConnection IsNot Nothing AndAlso mConnection.Db IsNot Nothing Then
+            If m.Success AndAlso mConnection IsNot Nothing AndAlso mConnection.Db IsNot Nothing Then
                 mConnection.ChangePassword(m.Groups(1).Value, m.Groups(2).Value)
                 Return 0
             End If
