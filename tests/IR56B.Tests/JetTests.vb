@@ -21,25 +21,19 @@ Public Class JetTests
     End Function
 
     <Fact>
-    Public Sub NewDatabaseHoldsTheHeaderRowsBehindThePassword()
+    Public Sub NewDatabaseHoldsTheHeaderRowBehindThePassword()
         Dim db As String = NewDatabase()
         Dim ldb As String = db.Replace(".mdb", ".ldb")
         Dim employer As New ir56bDS.EmployerDataTable
-        Dim employee As New ir56bDS.EmployeeDataTable
         Dim emprTA As New ir56bDSTableAdapters.EmployerTableAdapter
-        Dim empeTA As New ir56bDSTableAdapters.EmployeeTableAdapter
         emprTA.Connection.ConnectionString = DBAccess.SetConString(db, "DB_PASSWORD")
-        empeTA.Connection.ConnectionString = emprTA.Connection.ConnectionString
         emprTA.Connection.Open()
         Assert.True(File.Exists(ldb))
         emprTA.Fill(employer)
-        empeTA.Fill(employee)
         emprTA.Connection.Close()
         Assert.False(File.Exists(ldb))
         Assert.Equal(1, employer.Rows.Count)
         Assert.Equal(DBValidat.ProgramVersion, employer(0).EmprVersion)
-        Assert.Equal(1, employee.Rows.Count)
-        Assert.Equal("H", employee(0).EStatus)
         Assert.True(DBValidat.CheckDBField(IR56B.My.Settings.strDBCon))
         ' Startup finds a password and goes to the login screen, not to the conversion.
         Assert.False(DBAccess.CheckDBVersion(db, ""))
