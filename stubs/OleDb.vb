@@ -60,9 +60,9 @@ Namespace Global.System.Data.OleDb
 
         ' A new, empty database with the password of the connection string (ADOX Catalog.Create).
         Friend Shared Sub Create(ByVal conString As String)
-            Dim file As String = FilePath(conString)
-            If IO.File.Exists(file) Then Throw New OleDbException("Database already exists.", -2147217897)
-            Using con As New SqliteConnection("Data Source=" & file)
+            Dim dbFile As String = FilePath(conString)
+            If File.Exists(dbFile) Then Throw New OleDbException("Database already exists.", -2147217897)
+            Using con As New SqliteConnection("Data Source=" & dbFile)
                 con.Open()
                 Run(con, "CREATE TABLE " & PasswordTable & " (Password TEXT)")
                 Run(con, "INSERT INTO " & PasswordTable & " VALUES (?)", Part(conString, PasswordKey))
@@ -80,18 +80,18 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Overrides Sub Open()
-            Dim file As String = FilePath(mConString)
+            Dim dbFile As String = FilePath(mConString)
             Dim stored As String
             If Db IsNot Nothing Then Throw New InvalidOperationException("The connection is already open.")
-            If Not IO.File.Exists(file) Then Throw New OleDbException("Could not find file '" & file & "'.", -2147467259)
-            Db = New SqliteConnection("Data Source=" & file)
+            If Not File.Exists(dbFile) Then Throw New OleDbException("Could not find file '" & dbFile & "'.", -2147467259)
+            Db = New SqliteConnection("Data Source=" & dbFile)
             Try
                 Db.Open()
                 stored = CStr(Run(Db, "SELECT Password FROM " & PasswordTable))
             Catch ex As SqliteException
                 Db.Dispose()
                 Db = Nothing
-                Throw New OleDbException("Unrecognized database format '" & file & "'.", -2147467259)
+                Throw New OleDbException("Unrecognized database format '" & dbFile & "'.", -2147467259)
             End Try
             ' A database without a password opens with any.
             If stored <> "" And stored <> Part(mConString, PasswordKey) Then
@@ -99,7 +99,7 @@ Namespace Global.System.Data.OleDb
                 Db = Nothing
                 Throw New OleDbException("Not a valid password.", -2147217843)
             End If
-            mPath = file
+            mPath = dbFile
             Lock(1)
         End Sub
 
