@@ -26,7 +26,7 @@ Partial Public Class fIR56B
         End If
     End Sub
 
-    Private Sub FirstNameTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstNameTextBox.TextChanged
+    Private Sub FirstNameTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstNameTextBox.TextChanged, SurnameTextBox.TextChanged
         ' The status bar shows "Surname, First" and keeps the comma when only one part is filled,
         ' e.g. "Chan, ". It is cleared only when both names are empty.
         If Not SurnameTextBox.Text = "" Or Not FirstNameTextBox.Text = "" Then
@@ -307,13 +307,13 @@ Partial Public Class fIR56B
 
             ' The page in PreTab, the one being left, is checked before the new tab is shown.
             If PreTab = 0 Then
-                If Not CheckPage1() Then Return
+                If Not CheckPage1() Then e.Cancel = True
             ElseIf PreTab = 1 Then
-                If Not CheckPage2() Then Return
+                If Not CheckPage2() Then e.Cancel = True
             ElseIf PreTab = 2 Then
-                If Not CheckPage3() Then Return
+                If Not CheckPage3() Then e.Cancel = True
             ElseIf PreTab = 3 Then
-                If Not CheckPage4() Then Return
+                If Not CheckPage4() Then e.Cancel = True
             End If
         End If
     End Sub
@@ -454,6 +454,295 @@ Partial Public Class fIR56B
                 SetUpdate(True)
             End If
         End If
+    End Sub
+
+    Private Sub fIR56B_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The arrays are built before Fill, which moves the position and so runs SumTotalIncome.
+        Page1Ctrl = New TextBox() {SurnameTextBox, FirstNameTextBox, ChineseNameTextBox, HKIDTextBox, ChkDigitTextBox, _
+            PassportTextBox, SexTextBox, MStatusTextBox, SpouseNameTextBox, SpouseHKIDTextBox, SpouseChkDigitTextBox, _
+            SpousePassportTextBox, RAddress1TextBox, RAddress2TextBox, RAreaCodeTextBox, CAddressTextBox, CapacityTextBox, _
+            PEmployerTextBox, SheetNoTextBox}
+        IntCtrl = New TextBox() {EDay1TextBox, EMonth1TextBox, EYear1TextBox, EDay2TextBox, EMonth2TextBox, EYear2TextBox}
+        PeriodCtrl = New TextBox() {APeriodTextBox, BPeriodTextBox, CPeriodTextBox, DPeriodTextBox, EPeriodTextBox, _
+            FPeriodTextBox, GPeriodTextBox, HPeriodTextBox, IPeriodTextBox, JPeriodTextBox, KPeriod1TextBox, _
+            KPeriod2TextBox, KPeriod3TextBox, LPeriodTextBox, Q1PeriodTextBox, Q2PeriodTextBox}
+        IncomeCtrl = New TextBox() {AIncomeTextBox, BIncomeTextBox, CIncomeTextBox, DIncomeTextBox, EIncomeTextBox, _
+            FIncomeTextBox, GIncomeTextBox, HIncomeTextBox, IIncomeTextBox, JIncomeTextBox, KIncome1TextBox, _
+            KIncome2TextBox, KIncome3TextBox, LIncomeTextBox}
+        Page2Ctrl = New TextBox() {EDay1TextBox, EMonth1TextBox, EYear1TextBox, EDay2TextBox, EMonth2TextBox, EYear2TextBox, _
+            APeriodTextBox, BPeriodTextBox, CPeriodTextBox, DPeriodTextBox, EPeriodTextBox, FPeriodTextBox, GPeriodTextBox, _
+            HPeriodTextBox, IPeriodTextBox, JPeriodTextBox, KNature1TextBox, KPeriod1TextBox, KNature2TextBox, _
+            KPeriod2TextBox, KNature3TextBox, KPeriod3TextBox, LPeriodTextBox, AIncomeTextBox, BIncomeTextBox, _
+            CIncomeTextBox, DIncomeTextBox, EIncomeTextBox, FIncomeTextBox, GIncomeTextBox, HIncomeTextBox, _
+            IIncomeTextBox, JIncomeTextBox, KIncome1TextBox, KIncome2TextBox, KIncome3TextBox, LIncomeTextBox}
+        RentCtrl = New TextBox() {Q1Rent1TextBox, Q1Rent2TextBox, Q1Rent3TextBox, Q1Rent4TextBox, _
+            Q2Rent1TextBox, Q2Rent2TextBox, Q2Rent3TextBox, Q2Rent4TextBox}
+        Page3Ctrl = New TextBox() {QFlagTextBox, Q1Address1TextBox, Q1Address2TextBox, Q1NatureTextBox, Q1PeriodTextBox, _
+            Q1Rent1TextBox, Q1Rent2TextBox, Q1Rent3TextBox, Q1Rent4TextBox, Q2Address1TextBox, Q2Address2TextBox, _
+            Q2NatureTextBox, Q2PeriodTextBox, Q2Rent1TextBox, Q2Rent2TextBox, Q2Rent3TextBox, Q2Rent4TextBox}
+        Page4Ctrl = New TextBox() {OSeaFlagTextBox, OSeaAmountTextBox, OSeaNameTextBox, OSeaAddressTextBox, RemarkTextBox}
+        ' The HKID boxes in pairs: number, then its check digit.
+        HKIDCtrl = New TextBox() {HKIDTextBox, ChkDigitTextBox, SpouseHKIDTextBox, SpouseChkDigitTextBox}
+
+        For Each Page As TextBox() In New TextBox()() {Page1Ctrl, Page2Ctrl, Page3Ctrl, Page4Ctrl}
+            For Each Ctrl As TextBox In Page
+                AddHandler Ctrl.TextChanged, AddressOf PageCtrl_TextChanged
+            Next
+        Next
+        ' The date boxes take digits only, as the sheet number does.
+        For Each Ctrl As TextBox In IntCtrl
+            AddHandler Ctrl.KeyPress, AddressOf SheetNoTextBox_KeyPress
+        Next
+        For Each Ctrl As TextBox In PeriodCtrl
+            AddHandler Ctrl.KeyPress, AddressOf PeriodCtrl_KeyPress
+        Next
+        For Each Amounts As TextBox() In New TextBox()() {IncomeCtrl, RentCtrl}
+            For Each Ctrl As TextBox In Amounts
+                AddHandler Ctrl.KeyPress, AddressOf AmountCtrl_KeyPress
+                AddHandler Ctrl.LostFocus, AddressOf AmountCtrl_LostFocus
+            Next
+        Next
+
+        EmployeeTableAdapter.Fill(Ir56bDS.Employee)
+        ' New records take EMIDs counted on from the number of rows loaded.
+        RecordCourt = Ir56bDS.Employee.Rows.Count
+        EmptyRec = (RecordCourt = 0)
+        SetConditionMode("Search")
+        TShow.Enabled = EmptyRec
+    End Sub
+
+    Private Sub TShow_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TShow.Tick
+        ' Runs once after the form shows, as PerformClick needs a visible button.
+        TShow.Enabled = False
+        InfoBox(NoRecordMessage)
+        BtnCreNew.PerformClick()
+    End Sub
+
+    Private Sub BtnCreNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCreNew.Click
+        ' Create mode is set before AddNew, so PositionChanged gives the new row the defaults.
+        SetConditionMode("Create")
+        EmployeeBindingSource.AddNew()
+        SurnameTextBox.Focus()
+    End Sub
+
+    Private Sub BtnQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnQuit.Click
+        If CreateMode Or EditMode Then
+            ' Cancel. Search mode comes first, so PositionChanged shows the row left as loaded.
+            SetConditionMode("Search")
+            EmployeeBindingSource.CancelEdit()
+            EmployeeBindingSource_PositionChanged(sender, e)
+        Else
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub SetConditionMode(ByVal Mode As String)
+        ' "Search" browses the records. "Create" and "Edit" hold the form on one record until it is
+        ' saved or cancelled, so the other buttons and the navigator are off and Quit becomes Cancel.
+        CreateMode = (Mode = "Create")
+        EditMode = (Mode = "Edit")
+        For Each Ctrl As Control In New Control() {BtnCreNew, BtnSearch, BtnDelete, BTNPrint, BtnSaveFloppy, BtnPrtAll, BindingNavigator1}
+            Ctrl.Enabled = (Mode = "Search")
+        Next
+        BtnUpdate.Enabled = (Mode <> "Search")
+        If Mode = "Search" Then BtnQuit.Text = BtnQuitT Else BtnQuit.Text = BtnCancelT
+    End Sub
+
+    Private Sub SetUpdate(ByVal Updated As Boolean)
+        ' A change to a shown record turns on Save until it is saved or cancelled.
+        If Updated And Not CreateMode Then SetConditionMode("Edit")
+    End Sub
+
+    Private Sub PageCtrl_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' Modified is set by the user's typing, not by the binding showing another row. It is cleared
+        ' here, as not every platform clears it when the text is set.
+        If sender.Modified Then
+            sender.Modified = False
+            SetUpdate(True)
+        End If
+    End Sub
+
+    Private Sub SetupDataView()
+        EmpeRow = EmployeeBindingSource.Current
+    End Sub
+
+    Private Sub SetStatus(ByVal Status As String)
+        ' Checking the button raises its handler, which does nothing as CurStatus already holds the
+        ' status. Only records other than "O" carry a sheet number of their own.
+        Select Case Status
+            Case "A" : RBtnAStatus.Checked = True
+            Case "R" : RBtnRStatus.Checked = True
+            Case "S" : RBtnSStatus.Checked = True
+            Case Else : RBtnOStatus.Checked = True
+        End Select
+        SheetNoTextBox.Enabled = (Status <> "O")
+        If Status = "O" Then SheetNoTextBox.BackColor = SystemColors.Control Else SheetNoTextBox.BackColor = Color.White
+    End Sub
+
+    Private Sub RBtnStatus_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBtnOStatus.CheckedChanged, RBtnRStatus.CheckedChanged, RBtnSStatus.CheckedChanged
+        ' The fifth letter of the button's name is its status: RBtnOStatus gives "O".
+        Dim Status As String = Mid(sender.Name, 5, 1)
+        If EmployeeBindingSource.Position > -1 Then
+            If sender.Checked And CurStatus <> Status Then
+                CurStatus = Status
+                SetStatus(CurStatus)
+                SetUpdate(True)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The flags come from the row as well as from the boxes, and a row's value may be DBNull, so
+    ''' each is taken as an Object and read with ToString.
+    ''' </summary>
+    Private Sub ChkMarried(ByVal MStatus As Object)
+        ' "2" (married) opens the spouse's fields.
+        For Each Ctrl As TextBox In New TextBox() {SpouseNameTextBox, SpouseHKIDTextBox, SpouseChkDigitTextBox, SpousePassportTextBox}
+            Ctrl.Enabled = (MStatus.ToString = "2")
+        Next
+    End Sub
+
+    Private Sub ChkResidence(ByVal QFlag As Object)
+        ' "1" opens both places of residence, the other boxes of page 3. The designer's text for
+        ' QFlag calls this before Load has built the arrays.
+        For Each Ctrl As Control In TabPage3.Controls
+            If TypeOf Ctrl Is TextBox And Ctrl IsNot QFlagTextBox Then Ctrl.Enabled = (QFlag.ToString = "1")
+        Next
+    End Sub
+
+    Private Sub ChkOSeaFlag(ByVal OSeaFlag As Object)
+        ' "1" opens the amount, name and address of the non-Hong Kong company.
+        For Each Ctrl As TextBox In New TextBox() {OSeaAmountTextBox, OSeaNameTextBox, OSeaAddressTextBox}
+            Ctrl.Enabled = (OSeaFlag.ToString = "1")
+        Next
+    End Sub
+
+    Private Sub SumTotalIncome()
+        Dim Total As Double = 0
+        ' Val stops at a comma, so the grouping commas are dropped first.
+        For Each Ctrl As TextBox In IncomeCtrl
+            Total += Val(Replace(Ctrl.Text, ",", ""))
+        Next
+        ' The return file holds an employee's total in nine digits at most.
+        InvalidIncome = Total > 999999999
+        TotalTextBox.Text = Format(Total, "###,###,###,##0")
+    End Sub
+
+    Private Sub PeriodCtrl_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        If Not Check_Period_Char(e.KeyChar) Then e.KeyChar = Chr(0)
+    End Sub
+
+    Private Sub AmountCtrl_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        If Not Check_Int_Comma_Char(e.KeyChar) Then e.KeyChar = Chr(0)
+    End Sub
+
+    Private Sub AmountCtrl_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+        FieldText = sender.Text
+        ' ChkIncomeInput refuses a wrong character with its own message and groups the digits, so
+        ' "1234567" becomes "1,234,567". A figure too long for the box once grouped is refused too.
+        If ChkIncomeInput(FieldText) And FieldText.Length <= sender.MaxLength Then
+            sender.Text = FieldText
+            SumTotalIncome()
+        Else
+            If FieldText.Length > sender.MaxLength Then Errbox(InputInvalid)
+            sender.Focus()
+        End If
+    End Sub
+
+    Private Function CheckCurrentPage(ByVal Page As Integer) As Boolean
+        Select Case Page
+            Case 0 : Return CheckPage1()
+            Case 1 : Return CheckPage2()
+            Case 2 : Return CheckPage3()
+            Case Else : Return CheckPage4()
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' Shows the message, then the page and the box at fault, and returns False for the page check.
+    ''' PageChecking keeps the tab change from checking a page again and the HKID box from its own
+    ''' message.
+    ''' </summary>
+    Private Function PageError(ByVal Page As Integer, ByVal Ctrl As TextBox, ByVal Msg As String) As Boolean
+        PageChecking = True
+        Errbox(Msg)
+        TabControl1.SelectedIndex = Page
+        Ctrl.Focus()
+        PageChecking = False
+        Return False
+    End Function
+
+    Private Function CheckPage1() As Boolean
+        ' The sheet number is open, and needed, only for records other than "O".
+        If SheetNoTextBox.Enabled And Trim(SheetNoTextBox.Text) = "" Then Return PageError(0, SheetNoTextBox, SheetNoMsg)
+        If Trim(SurnameTextBox.Text) = "" Then Return PageError(0, SurnameTextBox, SurnameMsg)
+        If Trim(FirstNameTextBox.Text) = "" Then Return PageError(0, FirstNameTextBox, FirstNameMsg)
+        ' Check_HK_ID also refuses a number without its check digit, or a check digit alone.
+        For i As Integer = 0 To 2 Step 2
+            If HKIDCtrl(i).Text & HKIDCtrl(i + 1).Text <> "" AndAlso Not Check_HK_ID(HKIDCtrl(i).Text, HKIDCtrl(i + 1).Text) Then
+                Return PageError(0, HKIDCtrl(i), InvalidHKID)
+            End If
+        Next
+        If Trim(SexTextBox.Text) = "" Then Return PageError(0, SexTextBox, SexMsg)
+        If Trim(RAddress1TextBox.Text) = "" Then Return PageError(0, RAddress1TextBox, AddressMsg)
+        If Trim(RAreaCodeTextBox.Text) = "" Then Return PageError(0, RAreaCodeTextBox, AreaCodeMsg)
+        If Trim(CapacityTextBox.Text) = "" Then Return PageError(0, CapacityTextBox, CapacityMsg)
+        Return True
+    End Function
+
+    Private Function CheckPage2() As Boolean
+        Dim StartDate, EndDate As String
+        ' Day and month are zero-padded, so the dates compare as text (ReOrderSheetNo does so too).
+        For Each Ctrl As TextBox In IntCtrl
+            If Trim(Ctrl.Text) = "" Then Return PageError(1, Ctrl, PeriodMsg)
+            Ctrl.Text = Format(Val(Ctrl.Text), New String("0"c, Ctrl.MaxLength))
+        Next
+        If Not Check_Date(EDay1TextBox.Text & EMonth1TextBox.Text & EYear1TextBox.Text) Then Return PageError(1, EDay1TextBox, DateMsg)
+        If Not Check_Date(EDay2TextBox.Text & EMonth2TextBox.Text & EYear2TextBox.Text) Then Return PageError(1, EDay2TextBox, DateMsg)
+        ' The employment lies within the return year, from 1 April of the year before to 31 March.
+        StartDate = EYear1TextBox.Text & EMonth1TextBox.Text & EDay1TextBox.Text
+        EndDate = EYear2TextBox.Text & EMonth2TextBox.Text & EDay2TextBox.Text
+        If StartDate < CStr(CInt(My.Settings.RYear) - 1) & "0401" Then Return PageError(1, EDay1TextBox, StartDateMsg)
+        If EndDate > My.Settings.RYear & "0331" Then Return PageError(1, EDay2TextBox, EndDateMsg)
+        If StartDate > EndDate Then Return PageError(1, EDay1TextBox, SEDateMsg)
+        SumTotalIncome()
+        If InvalidIncome Then Return PageError(1, AIncomeTextBox, InvalidIncomeAmount)
+        Return True
+    End Function
+
+    Private Function CheckPage3() As Boolean
+        ' The first place of residence is needed only when QFlag "1" has opened its boxes.
+        If Trim(QFlagTextBox.Text) = "" Then Return PageError(2, QFlagTextBox, RIndicatorMsg)
+        If Q1Address1TextBox.Enabled And Trim(Q1Address1TextBox.Text) = "" Then Return PageError(2, Q1Address1TextBox, RAddressMsg)
+        If Q1NatureTextBox.Enabled And Trim(Q1NatureTextBox.Text) = "" Then Return PageError(2, Q1NatureTextBox, RNatureMsg)
+        If Q1PeriodTextBox.Enabled And Trim(Q1PeriodTextBox.Text) = "" Then Return PageError(2, Q1PeriodTextBox, RPeriodMsg)
+        Return True
+    End Function
+
+    Private Function CheckPage4() As Boolean
+        If Trim(OSeaFlagTextBox.Text) = "" Then Return PageError(3, OSeaFlagTextBox, OIndicatorMsg)
+        If OSeaNameTextBox.Enabled And Trim(OSeaNameTextBox.Text) = "" Then Return PageError(3, OSeaNameTextBox, ONameMsg)
+        Return True
+    End Function
+
+    Private Sub SurnameTextBox_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SurnameTextBox.KeyPress, FirstNameTextBox.KeyPress
+        ' Only the characters that the LostFocus checks allow: letters, comma, period, hyphen, space.
+        If Not (InStr(",.- ", e.KeyChar) > 0 Or Check_Eng_Char(e.KeyChar)) Then
+            Beep()
+            e.KeyChar = Chr(0)
+        End If
+    End Sub
+
+    Private Sub SurnameTextBox_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SurnameTextBox.LostFocus
+        ' As for the given name, the first bad character clears the field and keeps focus here.
+        For Each c As Char In SurnameTextBox.Text
+            If Not (InStr(",.- ", c) > 0 Or Check_Eng_Char(c)) Then
+                Beep()
+                SurnameTextBox.Text = ""
+                SurnameTextBox.Focus()
+                Exit For
+            End If
+        Next
     End Sub
 
 End Class
