@@ -249,6 +249,7 @@ Partial Public Class fIR56B
             ' afterwards means the table is empty, so a new record is started.
             Ir56bDS.Employee.Rows(EmployeeBindingSource.Position).Delete()
             EmployeeTableAdapter.Update(Me.Ir56bDS.Employee)
+            SetConditionMode("Search")
             If EmployeeBindingSource.Position < 0 Then
                 InfoBox("沒有記錄存在。請輸入新記錄。")
                 Me.BtnCreNew.PerformClick()
@@ -519,18 +520,21 @@ Partial Public Class fIR56B
     End Sub
 
     Private Sub BtnCreNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCreNew.Click
-        ' Create mode is set before AddNew, so PositionChanged gives the new row the defaults.
+        ' Create mode is set before AddNew, so PositionChanged gives the new row the defaults. The
+        ' new row comes last; not every platform moves to it.
         SetConditionMode("Create")
         EmployeeBindingSource.AddNew()
+        EmployeeBindingSource.MoveLast()
         SurnameTextBox.Focus()
     End Sub
 
     Private Sub BtnQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnQuit.Click
         If CreateMode Or EditMode Then
-            ' Cancel. Search mode comes first, so PositionChanged shows the row left as loaded.
-            SetConditionMode("Search")
+            ' Cancel. The binding may already have written to the row, so the table's unsaved
+            ' changes, this record's alone while the form is held on it, are rejected too.
+            Ir56bDS.Employee.RejectChanges()
             EmployeeBindingSource.CancelEdit()
-            EmployeeBindingSource_PositionChanged(sender, e)
+            SetConditionMode("Search")
         Else
             Me.Close()
         End If
@@ -546,6 +550,10 @@ Partial Public Class fIR56B
         Next
         BtnUpdate.Enabled = (Mode <> "Search")
         If Mode = "Search" Then BtnQuit.Text = BtnQuitT Else BtnQuit.Text = BtnCancelT
+        ' Back in Search mode the record shown takes its own status and flags again: PositionChanged
+        ' can come while a new record is saved or dropped, still in Create mode, and need not come
+        ' when a deleted record gives way to another.
+        If Mode = "Search" Then EmployeeBindingSource_PositionChanged(Me, EventArgs.Empty)
     End Sub
 
     Private Sub SetUpdate(ByVal Updated As Boolean)
@@ -640,8 +648,10 @@ Partial Public Class fIR56B
         FieldText = sender.Text
         ' ChkIncomeInput refuses a wrong character with its own message and groups the digits, so
         ' "1234567" becomes "1,234,567". A figure too long for the box once grouped is refused too.
+        ' The binding has taken the typed text before LostFocus, so the grouped one is written to it.
         If ChkIncomeInput(FieldText) And FieldText.Length <= sender.MaxLength Then
             sender.Text = FieldText
+            sender.DataBindings("Text").WriteValue()
             SumTotalIncome()
         Else
             If FieldText.Length > sender.MaxLength Then Errbox(InputInvalid)
@@ -692,10 +702,12 @@ Partial Public Class fIR56B
 
     Private Function CheckPage2() As Boolean
         Dim StartDate, EndDate As String
-        ' Day and month are zero-padded, so the dates compare as text (ReOrderSheetNo does so too).
+        ' Day and month are zero-padded, also in the row, so the dates compare as text (as in
+        ' ReOrderSheetNo).
         For Each Ctrl As TextBox In IntCtrl
             If Trim(Ctrl.Text) = "" Then Return PageError(1, Ctrl, PeriodMsg)
             Ctrl.Text = Format(Val(Ctrl.Text), New String("0"c, Ctrl.MaxLength))
+            Ctrl.DataBindings("Text").WriteValue()
         Next
         If Not Check_Date(EDay1TextBox.Text & EMonth1TextBox.Text & EYear1TextBox.Text) Then Return PageError(1, EDay1TextBox, DateMsg)
         If Not Check_Date(EDay2TextBox.Text & EMonth2TextBox.Text & EYear2TextBox.Text) Then Return PageError(1, EDay2TextBox, DateMsg)
