@@ -1,0 +1,92 @@
+Imports IR56B
+Imports System.Reflection
+
+' The employee records screen (J7) on a new database, as the user drives it: create, fill the four
+' pages, save and show again, and a page check that refuses the save.
+Public Class FIR56BTests
+    Implements IDisposable
+
+    ' The text of the last message box; Closer closes it (Mono shows it as a form of its own).
+    Private Shown As String = ""
+    Private WithEvents Closer As New Timer With {.Interval = 100}
+
+    Private Sub Closer_Tick() Handles Closer.Tick
+        For Each f As Form In Application.OpenForms
+            If f.GetType.Name = "MessageBoxForm" Then
+                Shown = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                f.Close()
+                Exit For
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Closer.Stop()
+    End Sub
+
+    Private Function NewForm() As fIR56B
+        Dim db As String = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString("N") & ".mdb")
+        IR56B.My.Settings.ir56bConnectionString = DBAccess.SetConString(db, "DB_PASSWORD")
+        IR56B.My.Settings.RYear = "2024"
+        DBAccess.DBCreate(IR56B.My.Settings.ir56bConnectionString)
+        DBAccess.CR_Employee(IR56B.My.Settings.ir56bConnectionString)
+        DBAccess.Add_HeaderRecord_Employee(IR56B.My.Settings.ir56bConnectionString)
+        Closer.Start()
+        Return Reopen(Nothing)
+    End Function
+
+    ' Shows the screen (again) on the database; an empty table's NoRecordMessage is skipped.
+    Private Shared Function Reopen(ByVal old As fIR56B) As fIR56B
+        If old IsNot Nothing Then old.Close()
+        Dim fm As New fIR56B
+        fm.Show()
+        fm.TShow.Enabled = False
+        Return fm
+    End Function
+
+    ' What the user types, taken by the binding as on leaving the box.
+    Private Shared Sub Type(ByVal ParamArray boxes As Object())
+        For i As Integer = 0 To boxes.Length - 1 Step 2
+            boxes(i).Text = boxes(i + 1)
+            boxes(i).DataBindings("Text").WriteValue()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub CreatedRecordIsSavedAndShownAgain()
+        Dim fm As fIR56B = NewForm()
+        fm.BtnCreNew.PerformClick()
+        Type(fm.SurnameTextBox, "CHAN", fm.FirstNameTextBox, "TAI MAN", fm.HKIDTextBox, "A123456", fm.ChkDigitTextBox, "3", _
+             fm.SexTextBox, "M", fm.MStatusTextBox, "1", fm.RAddress1TextBox, "1 MAIN ST", fm.RAreaCodeTextBox, "H", fm.CapacityTextBox, "CLERK")
+        ' A page's boxes are bound once the page is shown, as for the user.
+        fm.TabControl1.SelectedIndex = 1
+        Type(fm.EDay1TextBox, "1", fm.EMonth1TextBox, "4", fm.EYear1TextBox, "2023", fm.EDay2TextBox, "31", fm.EMonth2TextBox, "3", _
+             fm.EYear2TextBox, "2024", fm.AIncomeTextBox, "120,000", fm.BIncomeTextBox, "5,000")
+        fm.TabControl1.SelectedIndex = 2
+        Type(fm.QFlagTextBox, "0")
+        fm.TabControl1.SelectedIndex = 3
+        Type(fm.OSeaFlagTextBox, "0")
+        fm.BtnUpdate.PerformClick()
+        Assert.Equal("", Shown)
+        Assert.False(fm.BtnUpdate.Enabled)
+        fm = Reopen(fm)
+        Assert.Equal("CHAN", fm.SurnameTextBox.Text)
+        Assert.True(fm.RBtnOStatus.Checked)
+        fm.TabControl1.SelectedIndex = 1
+        Assert.Equal("04", fm.EMonth1TextBox.Text)
+        Assert.Equal("125,000", fm.TotalTextBox.Text)
+        fm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SaveWithoutSurnameIsRefusedWithItsMessage()
+        Dim fm As fIR56B = NewForm()
+        fm.BtnCreNew.PerformClick()
+        fm.BtnUpdate.PerformClick()
+        Assert.Equal("請輸入姓氏。", Shown)
+        Assert.True(fm.BtnUpdate.Enabled)
+        Assert.Equal(0, fm.EmployeeTableAdapter.Fill(New ir56bDS.EmployeeDataTable))
+        fm.Close()
+    End Sub
+
+End Class
