@@ -37,7 +37,7 @@ Public Class AdapterTests
     Public Sub ReOrderSheetNoRenumbersInNameOrder()
         ' EMID, EStatus, SheetNo, Surname, FirstName
         Dim ta = NewDB({"7", "O", "9", "WONG", "Ann"}, {"3", "A", "4", "CHAN", "Tai"}, {"5", "O", "2", "CHAN", "Man"})
-        Global.IR56B.My.MySettings.Default.RYear = "2024"
+        IR56B.My.Settings.RYear = "2024"
         DBAccess.ReOrderSheetNo(ta)
         Dim dt As New ir56bDS.EmployeeDataTable
         ta.Fill(dt)
