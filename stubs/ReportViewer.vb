@@ -6,9 +6,7 @@
 Namespace Global.Microsoft.Reporting.WinForms
 
     Public Enum ZoomMode
-        FullPage
         PageWidth
-        Percent
     End Enum
 
     Public Class ReportParameter
@@ -96,9 +94,10 @@ Namespace Global.Microsoft.Reporting.WinForms
                         sb.AppendLine("  " & field.Attributes("Name").Value & ": " & row(field.SelectSingleNode("r:DataField", ns).InnerText).ToString)
                     Next
                 Next
-                sb.AppendLine(count & " rows")
+                sb.AppendLine("Rows: " & count)
             Next
             Me.Text = sb.ToString
+            [Select](0, 0)
         End Sub
     End Class
 
