@@ -60,7 +60,7 @@ Partial Class fChgPwd
         Me.OldPassTextBox.ImeMode = System.Windows.Forms.ImeMode.Disable
         Me.OldPassTextBox.Location = New System.Drawing.Point(180, 26)
         Me.OldPassTextBox.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.OldPassTextBox.MaxLength = 8
+        Me.OldPassTextBox.MaxLength = 20
         Me.OldPassTextBox.Name = "OldPassTextBox"
         Me.OldPassTextBox.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.OldPassTextBox.Size = New System.Drawing.Size(256, 22)

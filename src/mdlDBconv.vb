@@ -23,7 +23,7 @@ Module mdlDBconv
     Public m_strMDBnameTmp As String = "2008a.ird"
     Public m_strMDBnameWorking As String = "workingmdb.ird"
 
-    Public m_strPassword As String = "ird"   '取消密碼後之密碼字串
+    Public m_strPassword As String = "DB_PASSWORD"   '取消密碼後之密碼字串
     Public Const m_strMDBname As String = "ir56b.mdb"
     Public Const m_strMDBnameWorkingIR56B As String = "workTmp1.MDB"
     Public Const m_strMDBnameWorkingChkSum As String = "workTmp2.MDB"
