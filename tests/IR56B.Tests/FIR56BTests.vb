@@ -2,7 +2,7 @@ Imports IR56B
 Imports System.Reflection
 
 ' The employee records screen (J7) on a new database, as the user drives it: create, fill the four
-' pages, save and show again, and a page check that refuses the save.
+' pages, save and show again, and a page check that refuses the save; its name search (J8).
 Public Class FIR56BTests
     Implements IDisposable
 
@@ -87,6 +87,26 @@ Public Class FIR56BTests
         Assert.True(fm.BtnUpdate.Enabled)
         Assert.Equal(0, fm.EmployeeTableAdapter.Fill(New ir56bDS.EmployeeDataTable))
         fm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub NameSearchGroupsByInitialAndMovesToThePickedName()
+        Dim db As String = NewDatabase({"1", "O", "1", "WONG", "ANN", "1"}, {"2", "O", "2", "CHEUNG", "KA", "1"}, {"3", "O", "3", "CHAN", "TAI", "1"})
+        Dim fm As fIR56B = IR56B.My.Forms.fIR56B
+        fm.Show()
+        fm.BtnSearch.PerformClick()
+        Dim tv As TreeView = IR56B.My.Forms.fNameSearch.TVNameList
+        Assert.Equal(2, tv.Nodes(2).Nodes.Count)
+        Assert.Equal("CHAN, TAI", tv.Nodes(2).Nodes(0).Text)
+        Assert.Equal("CHEUNG, KA", tv.Nodes(2).Nodes(1).Text)
+        Assert.Equal("WONG, ANN", tv.Nodes(22).Nodes(0).Text)
+        Assert.Equal("WONG", fm.SurnameTextBox.Text)
+        tv.SelectedNode = tv.Nodes(2).Nodes(1)
+        Assert.Equal("2", fm.EmployeeBindingSource.Current("EMID"))
+        Assert.Equal("CHEUNG", fm.SurnameTextBox.Text)
+        IR56B.My.Forms.fNameSearch.Close()
+        fm.Close()
+        Directory.Delete(db, True)
     End Sub
 
 End Class
