@@ -1,5 +1,4 @@
 Imports IR56B
-Imports System.Reflection
 Imports System.Security.Cryptography
 
 ' A database as J1 makes it and login opens it, with the employer (file number 12345676) and these
@@ -42,28 +41,7 @@ End Module
 ' The save screen (fSaveDir) of a save for disk (J12), as fIR56B shows it after fFileFormat: the
 ' return files it builds, the file name it insists on, and the folder it copies them to.
 Public Class FSaveDirTests
-    Implements IDisposable
-
-    ' The text of the last message box; Closer closes it and the control list report after it.
-    Private Shown As String = ""
-    Private WithEvents Closer As New Timer With {.Interval = 100}
-
-    Private Sub Closer_Tick() Handles Closer.Tick
-        For Each f As Form In Application.OpenForms
-            If f.GetType.Name = "MessageBoxForm" Then
-                Shown = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
-                f.Close()
-                Exit For
-            ElseIf TypeOf f Is fEmpeReport Then
-                f.Close()
-                Exit For
-            End If
-        Next
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Closer.Stop()
-    End Sub
+    Inherits FormTest
 
     <Fact>
     Public Sub SaveForDiskCopiesTheReturnIntoALowerCaseFolder()

@@ -1,36 +1,9 @@
 Imports IR56B
-Imports System.Reflection
 
 ' The employer screen (J6) on a new database, as the user drives it: Continue refuses a file
 ' number with a wrong check digit, then saves the employer details and closes the screen.
 Public Class FSubInfoTests
-    Implements IDisposable
-
-    ' The text of the last message box; Closer closes it (Mono shows it as a form of its own).
-    Private Shown As String = ""
-    Private WithEvents Closer As New Timer With {.Interval = 100}
-
-    Private Sub Closer_Tick() Handles Closer.Tick
-        For Each f As Form In Application.OpenForms
-            If f.GetType.Name = "MessageBoxForm" Then
-                Shown = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
-                f.Close()
-                Exit For
-            End If
-        Next
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Closer.Stop()
-    End Sub
-
-    ' What the user types, taken by the binding as on leaving the box.
-    Private Shared Sub Type(ByVal ParamArray boxes As Object())
-        For i As Integer = 0 To boxes.Length - 1 Step 2
-            boxes(i).Text = boxes(i + 1)
-            boxes(i).DataBindings("Text").WriteValue()
-        Next
-    End Sub
+    Inherits FormTest
 
     <Fact>
     Public Sub ContinueRefusesAWrongCheckDigitThenSavesTheEmployer()
