@@ -458,6 +458,18 @@ Partial Public Class fIR56B
     End Sub
 
     Private Sub fIR56B_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If CheckedLargeFont Then
+            Dim orgWidth As Integer = Me.Size.Width
+            Dim orgHeight As Integer = Me.Size.Height
+            Me.Font = New System.Drawing.Font(Me.Font.FontFamily, 12, System.Drawing.FontStyle.Bold)
+            Dim intX As Integer = WinLocationX(orgWidth, Me.Size.Width, Me.Location.X)
+            Dim intY As Integer = WinLocationX(orgHeight, Me.Size.Height, Me.Location.Y)
+            Me.Location = New Drawing.Point(intX, intY)
+        End If
+        ' The placeholder years become the previous and current RYear, as in fEmpeReport.
+        For Each YearLabel As Label In New Label() {EDay1Label, Label6}
+            YearLabel.Text = Replace(Replace(YearLabel.Text, "1010", Val(My.Settings.RYear) - 1), "1011", My.Settings.RYear)
+        Next
         ' The arrays are built before Fill, which moves the position and so runs SumTotalIncome.
         Page1Ctrl = New TextBox() {SurnameTextBox, FirstNameTextBox, ChineseNameTextBox, HKIDTextBox, ChkDigitTextBox, _
             PassportTextBox, SexTextBox, MStatusTextBox, SpouseNameTextBox, SpouseHKIDTextBox, SpouseChkDigitTextBox, _
@@ -714,8 +726,8 @@ Partial Public Class fIR56B
         ' The employment lies within the return year, from 1 April of the year before to 31 March.
         StartDate = EYear1TextBox.Text & EMonth1TextBox.Text & EDay1TextBox.Text
         EndDate = EYear2TextBox.Text & EMonth2TextBox.Text & EDay2TextBox.Text
-        If StartDate < CStr(CInt(My.Settings.RYear) - 1) & "0401" Then Return PageError(1, EDay1TextBox, StartDateMsg)
-        If EndDate > My.Settings.RYear & "0331" Then Return PageError(1, EDay2TextBox, EndDateMsg)
+        If StartDate < CStr(CInt(My.Settings.RYear) - 1) & "0401" Then Return PageError(1, EDay1TextBox, Replace(StartDateMsg, "0110", CInt(My.Settings.RYear) - 1))
+        If EndDate > My.Settings.RYear & "0331" Then Return PageError(1, EDay2TextBox, Replace(EndDateMsg, "0111", My.Settings.RYear))
         If StartDate > EndDate Then Return PageError(1, EDay1TextBox, SEDateMsg)
         SumTotalIncome()
         If InvalidIncome Then Return PageError(1, AIncomeTextBox, InvalidIncomeAmount)

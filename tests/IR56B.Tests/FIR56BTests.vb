@@ -1,7 +1,8 @@
 Imports IR56B
 
 ' The employee records screen (J7) on a new database, as the user drives it: create, fill the four
-' pages, save and show again, and a page check that refuses the save; its name search (J8).
+' pages (a start date before the year refused first), save and show again, and a page check that
+' refuses the save; its name search (J8).
 Public Class FIR56BTests
     Inherits FormTest
 
@@ -33,12 +34,18 @@ Public Class FIR56BTests
              fm.SexTextBox, "M", fm.MStatusTextBox, "1", fm.RAddress1TextBox, "1 MAIN ST", fm.RAreaCodeTextBox, "H", fm.CapacityTextBox, "CLERK")
         ' A page's boxes are bound once the page is shown, as for the user.
         fm.TabControl1.SelectedIndex = 1
-        Type(fm.EDay1TextBox, "1", fm.EMonth1TextBox, "4", fm.EYear1TextBox, "2023", fm.EDay2TextBox, "31", fm.EMonth2TextBox, "3", _
+        Assert.Equal("Period of employment for the year from 01 April 2023 to 31 March 2024", fm.EDay1Label.Text)
+        Assert.Equal("Particulars of Income accruing for the year from 01 April 2023 to 31 March 2024", fm.Label6.Text)
+        Type(fm.EDay1TextBox, "1", fm.EMonth1TextBox, "3", fm.EYear1TextBox, "2023", fm.EDay2TextBox, "31", fm.EMonth2TextBox, "3", _
              fm.EYear2TextBox, "2024", fm.AIncomeTextBox, "120,000", fm.BIncomeTextBox, "5,000")
         fm.TabControl1.SelectedIndex = 2
         Type(fm.QFlagTextBox, "0")
         fm.TabControl1.SelectedIndex = 3
         Type(fm.OSeaFlagTextBox, "0")
+        fm.BtnUpdate.PerformClick()
+        Assert.Equal("開始日期不可早於2023年4月1日。", Shown)
+        Shown = ""
+        Type(fm.EMonth1TextBox, "4")
         fm.BtnUpdate.PerformClick()
         Assert.Equal("", Shown)
         Assert.False(fm.BtnUpdate.Enabled)

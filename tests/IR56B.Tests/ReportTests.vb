@@ -1,8 +1,23 @@
 Imports IR56B
 
-' The control list that ends a save for upload or disk (J11, J12): fEmpeReport with PrintControl 2
-' right after the save has computed its code, file size and totals.
+' fEmpeReport: one employee's form (J9, PrintControl 0), and the control list that ends a save for
+' upload or disk (J11, J12, PrintControl 2) right after the save has computed its code, file size and totals.
 Public Class ReportTests
+
+    <Fact>
+    Public Sub OneEmployeesFormShowsTheChosenRowAlone()
+        Dim dir As String = NewDatabase({"1", "O", "1", "CHAN", "TAI", "120,000"}, {"2", "O", "2", "LEE", "KA", "255,000"})
+        IR56B.My.Settings.EMIDSelect = "2"
+        IR56B.My.Settings.PrintControl = 0
+        Dim fm As New fEmpeReport
+        fm.Show()
+        Dim shown As String = fm.ReportViewer1.Text
+        fm.Close()
+        Assert.Contains("Surname: LEE" & Environment.NewLine, shown)
+        Assert.DoesNotContain("CHAN", shown)
+        Assert.Contains("Rows: 1" & Environment.NewLine, shown)
+        Directory.Delete(dir, True)
+    End Sub
 
     <Fact>
     Public Sub ControlListCarriesWhatTheSaveComputed()
