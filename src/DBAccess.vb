@@ -940,6 +940,7 @@ ERR_CheckDBVersion:
         EmpeTA_Tmp.Update(Empe_RtnTable)
 Exit_CrRtnEmployee:
         Empe_DataTable.Dispose()
+        Empe_TableAdapter.Connection.Close()
         Empe_TableAdapter.Dispose()
         Empe_RtnTable.Dispose()
         EmpeTA_Tmp.Dispose()
@@ -1181,8 +1182,10 @@ Exit_CrRtnEmployee:
         ' DBFileSize now holds the XML file's size, replacing any earlier database size.
         DBFileSize = CInt(FileLen(PathName))
         Empe_DataTable.Dispose()
+        Empe_TableAdapter.Connection.Close()
         Empe_TableAdapter.Dispose()
         Empr_DataTable.Dispose()
+        Empr_TableAdapter.Connection.Close()
         Empr_TableAdapter.Dispose()
     End Sub
 End Module

@@ -583,7 +583,7 @@ InvalidHKID:
         Dim P1, P2, P3, P4, P5, P6, P7, P8, PT As Integer
 
         If Not CheckHKID(InHKIDStr) Then
-            Return True
+            Return False
         ElseIf InHKIDStr <> "" And InChkDigitStr = "" Then
             Return False
         ElseIf InHKIDStr = "" And InChkDigitStr <> "" Then

@@ -13,7 +13,7 @@ Partial Module DBValidat
     Public strNullName As String = ""
 
     Public Sub Msginfo(ByVal inMsg As String)
-        MsgBox(inMsg, vbInformation Or vbYes Or vbNo, "DORLENEX InfoBox")
+        MsgBox(inMsg, vbInformation Or vbYesNo, "DORLENEX InfoBox")
 
     End Sub
 

@@ -41,7 +41,7 @@ Module StartupM
                 MessageBox.Show(msg1.Replace("xxxxxxxx", strDbPath).ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
-        ElseIf My.Computer.FileSystem.DirectoryExists(strDbPath) Then
+        ElseIf My.Computer.FileSystem.DirectoryExists(Application.CommonAppDataPath) Then
             If Not Check_Folder_Access(Application.CommonAppDataPath & "\", Security.AccessControl.FileSystemRights.WriteData) Then
                 MessageBox.Show(msg3.Replace("xxxxxxxx", Application.CommonAppDataPath).ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
                 Exit Sub

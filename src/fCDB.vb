@@ -13,7 +13,7 @@ Public Class fCDB
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         Else
-            Cancel_Button.PerformClick()
+            Cancel_Button_Click(Cancel_Button, EventArgs.Empty)
         End If
     End Sub
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click

@@ -51,7 +51,8 @@ Public Class fNameSearch
 
         ' Insert staff information in TreeView (TVNameList)
         For X = 0 To Me.Ir56bDS1.Employee.Rows.Count - 1
-            If Me.Ir56bDS1.Employee.Rows.Count > 0 Then
+            ' A surname that is empty or starts with no letter A to Z has no group and is left out.
+            If Me.Ir56bDS1.Employee.Rows.Count > 0 And UCase(Me.Ir56bDS1.Employee.Rows(X).Item("Surname").ToString) Like "[A-Z]*" Then
                 LetterIndex = UCase(Me.Ir56bDS1.Employee.Rows(X).Item("Surname").ToString(0))
                 dstr = CStr(Me.Ir56bDS1.Employee.Rows(X).Item("Surname")) + ", " + _
                        CStr(Me.Ir56bDS1.Employee.Rows(X).Item("FirstName"))

@@ -134,7 +134,7 @@ L1ErrHandler:
 
         If DBAccess.SaveMDB Then
             '-- Copy MDB to the specify directory
-            Tf = Replace(MDBFullPath, My.Settings.strBRN + ".MDB", "")
+            Tf = Replace(MDBFullPath, My.Settings.strBRN + ".MDB", "", , , CompareMethod.Text)
             ' The checksum database is saved beside the main file as ~~log~~.mdb, with its .ldb
             ' copied along too.
             My.Computer.FileSystem.CopyFile(m_strDBPath + "workTmp2.MDB", Tf + "~~log~~.mdb", True)
@@ -143,7 +143,7 @@ L1ErrHandler:
 
             My.Computer.FileSystem.CopyFile(m_strDBPath + "workTmp1.MDB", MDBFullPath, True)
             TfLdb = Replace("workTmp1.MDB", ".MDB", ".ldb")
-            Tf = Replace(MDBFullPath, ".MDB", ".ldb")
+            Tf = Replace(MDBFullPath, ".MDB", ".ldb", , , CompareMethod.Text)
             My.Computer.FileSystem.CopyFile(m_strDBPath + TfLdb, Tf, True)
         Else
             '-- Copy XML to the specify directory
@@ -354,9 +354,9 @@ L0:
                     lblDir.Text = txtDBpathDBname.Text
                     SelDir = sTotal
                 Else
-                    ' Declining restores the previously accepted path from lblDir.
+                    ' Declining restores the previously accepted path, and its folder, from lblDir.
                     txtDBpathDBname.Text = lblDir.Text
-                    SelDir = ("C:\")
+                    SelDir = Mid(lblDir.Text, 1, InStrRev(lblDir.Text, "\"))
                 End If
             Else
                 SelDir = sTotal

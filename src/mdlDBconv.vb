@@ -267,8 +267,8 @@ Module mdlDBconv
     End Sub
 
     ''' <summary>
-    ''' Each added row is written at once. A failure closes both databases, deletes the new and the
-    ''' old database files, and ends the program.
+    ''' Each added row is written at once. A failure closes both databases, deletes the new database
+    ''' file, keeps the old one, and ends the program.
     ''' </summary>
     Private Sub SaveEmployeeRecord()
 
@@ -284,7 +284,6 @@ Update_DataTable_Err:
 Upd_DB_Err:
         DatabaseClose()
         DeleteWorkingFile(m_strDBPath & m_strMDBnameTmp)
-        DeleteWorkingFile(m_strDBPath & m_strMDBname_old)
         End
 
     End Sub

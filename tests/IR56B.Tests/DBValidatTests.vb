@@ -2,6 +2,7 @@ Imports IR56B
 
 ' The rules of DBValidat that the employer screen (J6) and the employee screen (J7) rest on.
 Public Class DBValidatTests
+    Inherits FormTest
 
     <Fact>
     Public Sub CheckDateAcceptsRealDaysOnly()
@@ -16,6 +17,14 @@ Public Class DBValidatTests
         Assert.True(DBValidat.Check_HK_ID("A123456", "3"))
         Assert.False(DBValidat.Check_HK_ID("A123456", "4"))
         Assert.False(DBValidat.Check_HK_ID("A123456", ""))
+        Assert.False(DBValidat.Check_HK_ID("12345", "6"))
+    End Sub
+
+    <Fact>
+    Public Sub InfoMessageOffersYesAndNo()
+        Closer.Start()
+        DBValidat.Msginfo("X")
+        Assert.Equal(MessageBoxButtons.YesNo, Buttons)
     End Sub
 
     <Fact>

@@ -71,7 +71,8 @@ Public Class FIR56BTests
 
     <Fact>
     Public Sub NameSearchGroupsByInitialAndMovesToThePickedName()
-        Dim db As String = NewDatabase({"1", "O", "1", "WONG", "ANN", "1"}, {"2", "O", "2", "CHEUNG", "KA", "1"}, {"3", "O", "3", "CHAN", "TAI", "1"})
+        Dim db As String = NewDatabase({"1", "O", "1", "WONG", "ANN", "1"}, {"2", "O", "2", "CHEUNG", "KA", "1"}, {"3", "O", "3", "CHAN", "TAI", "1"}, _
+                                           {"4", "O", "4", "-LAM", "PO", "1"})
         Dim fm As fIR56B = IR56B.My.Forms.fIR56B
         fm.Show()
         fm.BtnSearch.PerformClick()
@@ -80,6 +81,8 @@ Public Class FIR56BTests
         Assert.Equal("CHAN, TAI", tv.Nodes(2).Nodes(0).Text)
         Assert.Equal("CHEUNG, KA", tv.Nodes(2).Nodes(1).Text)
         Assert.Equal("WONG, ANN", tv.Nodes(22).Nodes(0).Text)
+        ' A surname that starts with no letter has no group.
+        Assert.Equal(0, tv.Nodes(11).Nodes.Count)
         Assert.Equal("WONG", fm.SurnameTextBox.Text)
         tv.SelectedNode = tv.Nodes(2).Nodes(1)
         Assert.Equal("2", fm.EmployeeBindingSource.Current("EMID"))

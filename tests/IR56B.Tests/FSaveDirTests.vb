@@ -42,12 +42,13 @@ Public Class FSaveDirTests
         Assert.Equal("SUNNY LTD", er(0).EmprName)
         Assert.Equal(2, rtnEE.Fill(New ir56bDS.EmployeeDataTable))
 
-        ' Another file name is refused; the file number's name in a lower-case folder is taken.
+        ' Another file name is refused; the file number's name, typed in lower case, in a lower-case
+        ' folder is taken.
         fm.txtDBpathDBname.Text = dest.Replace("/", "\") & "\12345678.MDB"
         fm.btnOK.PerformClick()
         Assert.Equal("不可改變檔案名稱。請重新輸入12345676.MDB！", Shown)
         Assert.Empty(Directory.GetFiles(dest))
-        fm.txtDBpathDBname.Text = dest.Replace("/", "\") & "\12345676.MDB"
+        fm.txtDBpathDBname.Text = dest.Replace("/", "\") & "\12345676.mdb"
         fm.btnOK.PerformClick()
         Assert.Contains("~~LOG~~.LDB", Shown)
         Dim names As New List(Of String)
@@ -55,7 +56,8 @@ Public Class FSaveDirTests
             names.Add(Path.GetFileName(f))
         Next
         names.Sort(StringComparer.Ordinal)
-        Assert.Equal({"12345676.MDB", "12345676.ldb", "~~log~~.ldb", "~~log~~.mdb"}, names.ToArray)
+        Assert.Equal({"12345676.ldb", "12345676.mdb", "~~log~~.ldb", "~~log~~.mdb"}, names.ToArray)
+        Assert.Equal(New FileInfo(work & "workTmp1.MDB").Length, New FileInfo(dest & "/12345676.mdb").Length)
         ' Mono ignores Close on the form OK left disabled, so the FormClosing cleanup waits for the
         ' program's end (StartupM); done here.
         DBAccess.ChkSumCon.Close()

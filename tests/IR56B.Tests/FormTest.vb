@@ -2,17 +2,20 @@ Imports IR56B
 Imports System.Reflection
 
 ' Base of the tests that drive the program's screens. Mono shows a message box as a form of its own:
-' Closer closes it and keeps its text in Shown, and closes the report window that a save opens.
+' Closer closes it and keeps its text in Shown and its buttons in Buttons, and closes the report
+' window that a save opens.
 Public MustInherit Class FormTest
     Implements IDisposable
 
     Protected Shown As String = ""
+    Protected Buttons As MessageBoxButtons
     Protected WithEvents Closer As New Timer With {.Interval = 100}
 
     Private Sub Closer_Tick() Handles Closer.Tick
         For Each f As Form In Application.OpenForms
             If f.GetType.Name = "MessageBoxForm" Then
                 Shown = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                Buttons = f.GetType.GetField("msgbox_buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
                 f.Close()
                 Exit For
             ElseIf TypeOf f Is fEmpeReport Then
