@@ -46,7 +46,7 @@ Partial Public Class fIR56B
                 ' The message appears only when leaving from the first tab. From other tabs, focus
                 ' and the first tab are restored without a message.
                 If TabControl1.SelectedIndex = 0 Then
-                    Errbox("香港身分證號碼不正確，請重新輸入。")
+                    Errbox(InvalidHKID)
                 End If
                 HKIDTextBox.Focus()
                 TabControl1.SelectedIndex = 0
@@ -165,7 +165,7 @@ Partial Public Class fIR56B
         If Check_Int0_Char(e.KeyChar) Then
             QFlagTextBox.Update()
         Else
-            Errbox("提供居所指示不正確。請輸入'0'或'1'。")
+            Errbox(InvalidRes)
             e.KeyChar = Chr(0)
         End If
     End Sub
@@ -224,10 +224,10 @@ Partial Public Class fIR56B
         TabControl1.SelectedIndex = 0
         EmpeRow.Row("EStatus") = CurStatus
         ' A new record takes the counter as its EMID, then the counter advances. For example,
-        ' RecordCourt 12 gives EMID "12" and leaves 13 for the next record.
+        ' RecordCount 12 gives EMID "12" and leaves 13 for the next record.
         If CreateMode Then
-            EmpeRow.Row("EMID") = RecordCourt.ToString
-            RecordCourt += 1
+            EmpeRow.Row("EMID") = RecordCount.ToString
+            RecordCount += 1
         End If
         ' Validate and EndEdit push pending control edits into the row first. Otherwise Update
         ' would not write the last typed value.
@@ -242,7 +242,7 @@ Partial Public Class fIR56B
     End Sub
 
     Private Sub BtnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelete.Click
-        If ConfirmBox("刪除一位僱員的記錄！") Then
+        If ConfirmBox(DeletedRec) Then
             Validate()
             EmployeeBindingSource.EndEdit()
             ' Delete only marks the row; Update sends it to the database. A negative Position
@@ -251,7 +251,7 @@ Partial Public Class fIR56B
             EmployeeTableAdapter.Update(Me.Ir56bDS.Employee)
             SetConditionMode("Search")
             If EmployeeBindingSource.Position < 0 Then
-                InfoBox("沒有記錄存在。請輸入新記錄。")
+                InfoBox(NoRecordMessage)
                 Me.BtnCreNew.PerformClick()
             End If
         End If
@@ -273,15 +273,14 @@ Partial Public Class fIR56B
         If e.KeyCode = Keys.PageUp Or e.KeyCode = Keys.PageDown Then
             ' The page changes only when the current page passes its check.
             If CheckCurrentPage(TabControl1.SelectedIndex) Then
-                ' KeyValue 34 is Page Down and 33 is Page Up. Both wrap around the four tabs:
-                ' forward from 3 goes to 0, back from 0 goes to 3.
-                If e.KeyValue = 34 Then
+                ' Both keys wrap around the four tabs: forward from 3 goes to 0, back from 0 goes to 3.
+                If e.KeyCode = Keys.PageDown Then
                     If TabControl1.SelectedIndex = 3 Then
                         TabControl1.SelectedTab = TabControl1.TabPages(0)
                     Else
                         TabControl1.SelectedIndex = TabControl1.SelectedIndex + 1
                     End If
-                ElseIf e.KeyValue = 33 Then
+                ElseIf e.KeyCode = Keys.PageUp Then
                     If TabControl1.SelectedIndex = 0 Then
                         TabControl1.SelectedTab = TabControl1.TabPages(3)
                     Else
@@ -400,12 +399,10 @@ Partial Public Class fIR56B
 
     Private Sub BtnSaveFloppy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveFloppy.Click
         Dim ShowMsg As String, Title As String = "儲存以作提交"
-        If ConfirmBox("程式會將IR56B紀錄自動排序，儲存新紀錄檔案作提交稅務局之用。" & vbLf & "請按「是」繼續。") Then
+        If ConfirmBox(SaveConfirm) Then
             'first, check whether there is any old record not up to date
             If OldRecExist Then
-                Errbox("程式發現有原本的記錄沒有更新，這些記錄將不會儲存在磁碟內。" &
-                       "你必須在儲存資料到磁碟前，更新或刪除這些記錄。請按「是」鍵離開及更改記錄！" &
-                            vbLf & "(" & OldRecName & ")")
+                Errbox(OldRecMsg & vbLf & "(" & OldRecName & ")")
                 Exit Sub
             End If
             'Then ensure all data is correct
@@ -419,9 +416,7 @@ Partial Public Class fIR56B
                 Ir56bDS.Employee.Clear()
                 EmployeeTableAdapter.Fill(Ir56bDS.Employee)
                 If OldRecExist Then
-                    Errbox("程式發現有原本的記錄沒有更新，這些記錄將不會儲存在磁碟內。" &
-                           "你必須在儲存資料到磁碟前，更新或刪除這些記錄。請按「是」鍵離開及更改記錄！" &
-                                vbLf & "(" & OldRecName & ")")
+                    Errbox(OldRecMsg & vbLf & "(" & OldRecName & ")")
                     Me.Cursor = Cursors.Default
                     Me.Enabled = True
                     Exit Sub
@@ -518,8 +513,8 @@ Partial Public Class fIR56B
 
         EmployeeTableAdapter.Fill(Ir56bDS.Employee)
         ' New records take EMIDs counted on from the number of rows loaded.
-        RecordCourt = Ir56bDS.Employee.Rows.Count
-        EmptyRec = (RecordCourt = 0)
+        RecordCount = Ir56bDS.Employee.Rows.Count
+        EmptyRec = (RecordCount = 0)
         SetConditionMode("Search")
         TShow.Enabled = EmptyRec
     End Sub
