@@ -137,17 +137,17 @@ L1ErrHandler:
             Tf = Replace(MDBFullPath, My.Settings.strBRN + ".MDB", "", , , CompareMethod.Text)
             ' The checksum database is saved beside the main file as ~~log~~.mdb, with its .ldb
             ' copied along too.
-            My.Computer.FileSystem.CopyFile(m_strDBPath + "workTmp2.MDB", Tf + "~~log~~.mdb", True)
-            TfLdb = Replace("workTmp2.MDB", ".MDB", ".ldb")
+            My.Computer.FileSystem.CopyFile(m_strDBPath + m_strMDBnameWorkingChkSum, Tf + "~~log~~.mdb", True)
+            TfLdb = Replace(m_strMDBnameWorkingChkSum, ".MDB", ".ldb")
             My.Computer.FileSystem.CopyFile(m_strDBPath + TfLdb, Tf + "~~log~~.ldb", True)
 
-            My.Computer.FileSystem.CopyFile(m_strDBPath + "workTmp1.MDB", MDBFullPath, True)
-            TfLdb = Replace("workTmp1.MDB", ".MDB", ".ldb")
+            My.Computer.FileSystem.CopyFile(m_strDBPath + m_strMDBnameWorkingIR56B, MDBFullPath, True)
+            TfLdb = Replace(m_strMDBnameWorkingIR56B, ".MDB", ".ldb")
             Tf = Replace(MDBFullPath, ".MDB", ".ldb", , , CompareMethod.Text)
             My.Computer.FileSystem.CopyFile(m_strDBPath + TfLdb, Tf, True)
         Else
             '-- Copy XML to the specify directory
-            My.Computer.FileSystem.CopyFile(m_strDBPath + "workTmp1.XML", MDBFullPath, True)
+            My.Computer.FileSystem.CopyFile(m_strDBPath + m_strXMLnameWorkingIR56B, MDBFullPath, True)
         End If
 
         Return True
@@ -183,14 +183,14 @@ L0:
     Private Sub frmSaveDir_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         If DBValidat.CheckedLargeFont Then
-            Dim Dum1 As Integer
-            Dim Dum2 As Integer
+            Dim intX As Integer
+            Dim intY As Integer
             Dim OldWidth As Integer = Me.Size.Width
             Dim OldHeight As Integer = Me.Size.Height
             Me.Font = New Font(Me.Font.FontFamily, 12, FontStyle.Bold)
-            Dum1 = DBValidat.WinLocationX(OldWidth, Me.Size.Width, Me.Location.X)
-            Dum2 = DBValidat.WinLocationX(OldHeight, Me.Size.Height, Me.Location.Y)
-            Me.Location = New Point(Dum1, Dum2)
+            intX = DBValidat.WinLocationX(OldWidth, Me.Size.Width, Me.Location.X)
+            intY = DBValidat.WinLocationX(OldHeight, Me.Size.Height, Me.Location.Y)
+            Me.Location = New Point(intX, intY)
         End If
 
         rtnDBSize = True
@@ -200,15 +200,15 @@ L0:
         DeleteTmpFile()
 
         If DBAccess.SaveMDB Then
-            strConMainMDB = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + m_strDBPath + "workTmp1.MDB"
-            strConSumMDB = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + m_strDBPath + "workTmp2.MDB"
+            strConMainMDB = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + m_strDBPath + m_strMDBnameWorkingIR56B
+            strConSumMDB = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + m_strDBPath + m_strMDBnameWorkingChkSum
 
             DBAccess.ChkSumCon = New OleDbConnection(strConSumMDB)
 
             DBAccess.EmprTA_Tmp = New IR56B.ir56bDSTableAdapters.EmployerTableAdapter
             DBAccess.EmpeTA_Tmp = New IR56B.ir56bDSTableAdapters.EmployeeTableAdapter
 
-            strFileTxt = m_strDBPath + "workTmp3.ird"
+            strFileTxt = m_strDBPath + m_strWorkingTextFileName
             DBAccess.OpenTextFile(strFileTxt)
 
             '-- Create returns.MDB and append data from dsTmp
@@ -216,7 +216,7 @@ L0:
             ' The text file must be closed here because CR_CheckSum reads strFileTxt below.
             DBAccess.CloseTextFile()
         Else
-            DBAccess.CrRtnXML(m_strDBPath + "workTmp1.XML")
+            DBAccess.CrRtnXML(m_strDBPath + m_strXMLnameWorkingIR56B)
         End If
 
         If DBAccess.SaveErr Then
@@ -235,7 +235,7 @@ L0:
             btnChgDir.Text = "更改儲存資料夾(&F)"
 
             If DBAccess.SaveMDB Then
-                DBAccess.CR_CheckSum(strConSumMDB, strFileTxt, m_strDBPath + "workTmp1.MDB")
+                DBAccess.CR_CheckSum(strConSumMDB, strFileTxt, m_strDBPath + m_strMDBnameWorkingIR56B)
                 txtDBpathDBname.Text = "C:\" + My.Settings.strBRN + ".MDB"
                 Label2.Text = lbl2MDBMsg
             Else
@@ -275,7 +275,7 @@ L0:
 
         'Check Access Write Permission
         If DBValidat.Check_Folder_Access(SelDir, FileSystemRights.WriteData) = False Then
-            System.Windows.Forms.MessageBox.Show(PathErrMsg1.Replace("NNNN", SelDir).ToString, "Error", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error, System.Windows.Forms.MessageBoxDefaultButton.Button1)
+            System.Windows.Forms.MessageBox.Show(PathErrMsg1.Replace("NNNN", SelDir), "Error", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error, System.Windows.Forms.MessageBoxDefaultButton.Button1)
             GoTo L0
         End If
 
@@ -321,45 +321,45 @@ L0:
     End Sub
 
     Private Sub btnChgDir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnChgDir.Click
-        Dim sTotal As String
+        Dim strFolder As String
 
         FBDialog.ShowDialog()
 
         ' The dialog result is not checked. Only an empty selection stops here.
         If FBDialog.SelectedPath = "" Then Exit Sub
 
-        sTotal = FBDialog.SelectedPath.ToString
+        strFolder = FBDialog.SelectedPath
         ' A root such as "D:\" already ends with a backslash. "D:\Tax" becomes "D:\Tax\".
-        If (FBDialog.SelectedPath.ToString.Length > 3) Then
-            sTotal = sTotal + "\"
+        If (FBDialog.SelectedPath.Length > 3) Then
+            strFolder = strFolder + "\"
         End If
         'Check Access Write Permission
-        If DBValidat.Check_Folder_Access(sTotal, FileSystemRights.WriteData) = False Then
-            If sTotal = "A:\" Then
+        If DBValidat.Check_Folder_Access(strFolder, FileSystemRights.WriteData) = False Then
+            If strFolder = "A:\" Then
                 System.Windows.Forms.MessageBox.Show(CDirMsg, "Error", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error, System.Windows.Forms.MessageBoxDefaultButton.Button1)
             Else
-                System.Windows.Forms.MessageBox.Show(PathErrMsg1.Replace("NNNN", sTotal).ToString, "Error", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error, System.Windows.Forms.MessageBoxDefaultButton.Button1)
+                System.Windows.Forms.MessageBox.Show(PathErrMsg1.Replace("NNNN", strFolder), "Error", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error, System.Windows.Forms.MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
         Else
             If DBAccess.SaveMDB Then
-                txtDBpathDBname.Text = sTotal + My.Settings.strBRN + ".MDB"
+                txtDBpathDBname.Text = strFolder + My.Settings.strBRN + ".MDB"
             Else
-                txtDBpathDBname.Text = sTotal + My.Settings.strBRN + ".XML"
+                txtDBpathDBname.Text = strFolder + My.Settings.strBRN + ".XML"
             End If
 
             If My.Computer.FileSystem.FileExists(txtDBpathDBname.Text) Then
                 If (System.Windows.Forms.MessageBox.Show(FileExistMsg, Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes) Then
                     My.Computer.FileSystem.DeleteFile(txtDBpathDBname.Text)
                     lblDir.Text = txtDBpathDBname.Text
-                    SelDir = sTotal
+                    SelDir = strFolder
                 Else
                     ' Declining restores the previously accepted path, and its folder, from lblDir.
                     txtDBpathDBname.Text = lblDir.Text
                     SelDir = Mid(lblDir.Text, 1, InStrRev(lblDir.Text, "\"))
                 End If
             Else
-                SelDir = sTotal
+                SelDir = strFolder
                 lblDir.Text = txtDBpathDBname.Text
             End If
         End If
