@@ -315,12 +315,12 @@ InvalidField:
     End Function
 
     Public Function CheckLogin(ByVal strPass As String, ByVal i As Byte) As Integer
-        Dim In56Bdb As String = My.Settings.strDBPath
-        Dim Ctconnect As String = SetConString(In56Bdb, strPass)
+        Dim strDBPath As String = My.Settings.strDBPath
+        Dim strConString As String = SetConString(strDBPath, strPass)
         Dim DAdapter As New OleDbDataAdapter
         Dim DCBuilder As New OleDbCommandBuilder
         Dim DTable As New DataTable
-        Dim DBChkVersion As OleDbConnection = New OleDbConnection(Ctconnect)
+        Dim DBChkVersion As OleDbConnection = New OleDbConnection(strConString)
 
         Try
             DBChkVersion.Open()
@@ -495,7 +495,7 @@ InvalidField:
     End Function
 
     Public Function Check_BRN(ByRef strBRN As String) As Boolean
-        Dim i, Str1, Str2, Str3, Str4, Str5, Str6, Str7, Str8 As Integer
+        Dim i, Digit1, Digit2, Digit3, Digit4, Digit5, Digit6, Digit7, Digit8 As Integer
         Dim OutStr As String
         If Trim(strBRN) <> "" Then
             If Not IsNumeric(strBRN) Then
@@ -506,19 +506,19 @@ InvalidField:
                 ' Pads to eight digits, so 1234567 becomes 01234567. That padded form is written
                 ' back on success.
                 OutStr = Format(Int(strBRN), "#00000000")
-                Str1 = CInt(Mid(OutStr, 1, 1))
-                Str2 = CInt(Mid(OutStr, 2, 1))
-                Str3 = CInt(Mid(OutStr, 3, 1))
-                Str4 = CInt(Mid(OutStr, 4, 1))
-                Str5 = CInt(Mid(OutStr, 5, 1))
-                Str6 = CInt(Mid(OutStr, 6, 1))
-                Str7 = CInt(Mid(OutStr, 7, 1))
-                Str8 = CInt(Mid(OutStr, 8, 1))
+                Digit1 = CInt(Mid(OutStr, 1, 1))
+                Digit2 = CInt(Mid(OutStr, 2, 1))
+                Digit3 = CInt(Mid(OutStr, 3, 1))
+                Digit4 = CInt(Mid(OutStr, 4, 1))
+                Digit5 = CInt(Mid(OutStr, 5, 1))
+                Digit6 = CInt(Mid(OutStr, 6, 1))
+                Digit7 = CInt(Mid(OutStr, 7, 1))
+                Digit8 = CInt(Mid(OutStr, 8, 1))
                 ' The first seven digits are weighted 8,1,2,3,6,7,8, and the eighth must equal the
                 ' sum mod 10. Example: 12345676 gives 8+2+6+12+30+42+56 = 156, and 156 mod 10 = 6
                 ' matches the last digit.
-                i = Str1 * 8 + Str2 + Str3 * 2 + Str4 * 3 + Str5 * 6 + Str6 * 7 + Str7 * 8
-                If Str8 <> i Mod 10 Then
+                i = Digit1 * 8 + Digit2 + Digit3 * 2 + Digit4 * 3 + Digit5 * 6 + Digit6 * 7 + Digit7 * 8
+                If Digit8 <> i Mod 10 Then
                     Errbox("'" & strBRN & InvalidBRN)
                 Else
                     strBRN = OutStr
@@ -594,7 +594,7 @@ InvalidHKID:
         ' A single-letter number gets a leading space so that every form has nine characters and
         ' the check digit always sits at index 8.
         If TotalStr.Length = 8 Then TotalStr = " " & TotalStr
-        TotalStr = TotalStr.ToUpper.ToString
+        TotalStr = TotalStr.ToUpper
         TotalHKID = TotalStr.ToCharArray
         ChkStr = ""
         ' A non-digit in positions 2 to 7, or an array shorter than nine characters, raises an
@@ -765,7 +765,7 @@ DoneChk:
                     If (fsar.FileSystemRights And FSR) <> FSR Then GoTo ChkGroup
                     Return True
                 End If
-                If myPrincipal.IsInRole(fsar.IdentityReference.Value.ToString) Then
+                If myPrincipal.IsInRole(fsar.IdentityReference.Value) Then
                     If (fsar.FileSystemRights And FSR) = FSR Then _
                     Return True
                 End If
@@ -815,7 +815,7 @@ ChkGroup:
                     If (fsar.FileSystemRights And FSR) <> FSR Then GoTo ChkGroup
                     Return True
                 End If
-                If myPrincipal.IsInRole(fsar.IdentityReference.Value.ToString) Then
+                If myPrincipal.IsInRole(fsar.IdentityReference.Value) Then
                     If (fsar.FileSystemRights And FSR) = FSR Then _
                     Return True
                 End If
@@ -852,7 +852,7 @@ ChkGroup:
             Dim TargetType As Type = Type.GetType("System.Security.Principal.NTAccount")
             Dim authRules As AuthorizationRuleCollection = fsecurity.GetAccessRules(True, True, TargetType)
             For Each fsar As FileSystemAccessRule In authRules
-                If fsar.IdentityReference.Value.ToString = BUILTIN Then
+                If fsar.IdentityReference.Value = BUILTIN Then
                     If (fsar.FileSystemRights And FSR) = FSR Then
                         ChangeAccessControl = True
                         Exit Function

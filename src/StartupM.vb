@@ -23,9 +23,9 @@ Module StartupM
         strVSFile = Application.UserAppDataPath
         ' Maps the roaming data path onto the matching VirtualStore folder; a copy of ir56b.mdb
         ' found there stops startup.
-        strVSFile = strVSFile.Replace("Roaming\BELNEMEX", "Local\VirtualStore\ProgramData\BELNEMEX").ToString & "\ir56b.mdb"
-        If My.Computer.FileSystem.FileExists(strVSFile.ToString) Then
-            MessageBox.Show(msg.Replace("xxxxxxxx", strVSFile).ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
+        strVSFile = strVSFile.Replace("Roaming\BELNEMEX", "Local\VirtualStore\ProgramData\BELNEMEX") & "\ir56b.mdb"
+        If My.Computer.FileSystem.FileExists(strVSFile) Then
+            MessageBox.Show(msg.Replace("xxxxxxxx", strVSFile), "Error", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
         '-------------------------------------
@@ -38,12 +38,12 @@ Module StartupM
 
         If My.Computer.FileSystem.FileExists(strDbPath) Then
             If Not Check_File_Access(Application.CommonAppDataPath & "\ir56b.mdb", Security.AccessControl.FileSystemRights.Write) Then
-                MessageBox.Show(msg1.Replace("xxxxxxxx", strDbPath).ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
+                MessageBox.Show(msg1.Replace("xxxxxxxx", strDbPath), "Error", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
         ElseIf My.Computer.FileSystem.DirectoryExists(Application.CommonAppDataPath) Then
             If Not Check_Folder_Access(Application.CommonAppDataPath & "\", Security.AccessControl.FileSystemRights.WriteData) Then
-                MessageBox.Show(msg3.Replace("xxxxxxxx", Application.CommonAppDataPath).ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
+                MessageBox.Show(msg3.Replace("xxxxxxxx", Application.CommonAppDataPath), "Error", MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
         End If
