@@ -84,7 +84,6 @@ Module mdlDBconv
     ''' &amp; "B" &amp; vbCrLf becomes "A B".
     ''' </summary>
     Public Function SkipSelChar(ByRef InStr As String) As String
-        Const vbNullChar As String = Chr(0)
         SkipSelChar = InStr.Replace(vbNullChar, "").Replace(vbTab, " ").Replace(vbLf, "").Replace(vbCr, "").Replace(Chr(255), "")
     End Function
 
@@ -309,13 +308,13 @@ Upd_DB_Err:
         ' terminates.
         On Error GoTo Err_RenameFile
 
-        Dim lcFileInfo1 As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(strDBPath & m_strMDBnameTmp)
+        Dim lcTmpFileInfo As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(strDBPath & m_strMDBnameTmp)
         intStep = 11
-        Dim lcFileInfo99 As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(strDBPath & m_strMDBname_old)
+        Dim lcOldFileInfo As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(strDBPath & m_strMDBname_old)
 
-        lcFileInfo1.Refresh()
+        lcTmpFileInfo.Refresh()
         intStep = 12
-        lcFileInfo99.Refresh()
+        lcOldFileInfo.Refresh()
         If My.Computer.FileSystem.FileExists((strDBPath & m_strMDBnameTmp)) Then
             ' Three-step swap: the new database moves to the working name, the old one is kept
             ' under the temporary name, then the new one takes the old name. Each rename needs a
